@@ -1022,7 +1022,7 @@ Partial Class JK_FrmRegistrationWithMnEid
         '
         'toselect
         '
-        Me.toselect.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.toselect.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.toselect.HeaderText = "SELECT"
         Me.toselect.Name = "toselect"
         Me.toselect.ReadOnly = True

@@ -428,10 +428,10 @@ L0:
 
         FGetPath = FGetPath & "\" & KeyFileName
 
-        If Not File.Exists(FGetPath) Then
+        If Not System.IO.File.Exists(FGetPath) Then
 
         Else
-            File.Delete(FGetPath)
+            System.IO.File.Delete(FGetPath)
         End If
 
         Dim objWriter As New System.IO.StreamWriter(FGetPath, False)
@@ -459,7 +459,7 @@ L0:
         FileName = My.Application.Info.DirectoryPath
         FGetPath = FileName & "\RegKeySet\" & KeyFileName
 
-        If Not File.Exists(FGetPath) Then
+        If Not System.IO.File.Exists(FGetPath) Then
             Return "0"
         End If
 

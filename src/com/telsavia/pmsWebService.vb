@@ -5,6 +5,7 @@ Imports System.Xml.Serialization
 
 Namespace com.telsavia
     
+    <System.Web.Services.WebServiceBindingAttribute(Name:="pmsWebServiceSoap", [Namespace]:="http://tempuri.org/")>  _
     Partial Public Class pmsWebService
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
