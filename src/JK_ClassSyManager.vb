@@ -145,6 +145,8 @@ Public Class JK_ClassSyManager
 ' Without CheckOnlineOnly this runs on into L1, so a failed service call falls back to the offline
 ' check.
 L0:
+        ' GoTo -1 ends the error being handled, so the next On Error takes effect.
+        On Error GoTo -1
         On Error GoTo L3
         If CheckOnlineOnly = True Then
             JK_LoadWebserviceForGuidCreation = ""
@@ -156,6 +158,7 @@ L0:
 L1:
         pms.JK_ApplicationLogWritterText("xx1: =" & Err.GetException.ToString)
         ' L3 logs and resumes, so the offline steps go on past errors until L4 is set.
+        On Error GoTo -1
         On Error GoTo L3
         If CheckOnlineOnly = True Then
             JK_LoadWebserviceForGuidCreation = ""
