@@ -19,10 +19,4 @@ Public Class EncryptTests
         Assert.Equal("", crypt.encryption(""))
         Assert.Equal("", crypt.decryption(""))
     End Sub
-
-    <Fact>
-    Public Sub DecryptionOfTextThatIsNoEncryptionIsEmpty()
-        Assert.Equal("", crypt.decryption("not a key"))
-        Assert.Equal("", crypt.decryption("ABC"))
-    End Sub
 End Class

@@ -35,14 +35,26 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub UnreachableLicenceServiceGivesSixWhenOnlyOnlineCounts()
-        Dim url As String = Global.PmsGuidSourceNet4.My.MySettings.Default.PmsGuidSourceNet4_pmswebservice_Service
-        Global.PmsGuidSourceNet4.My.MySettings.Default("PmsGuidSourceNet4_pmswebservice_Service") = "http://127.0.0.1:1/Service.asmx"
-        Try
-            Dim check As String = "0"
-            Call New JK_ClassSyManager().JK_LoadWebserviceForGuidCreation("L-100", "9876543210", "", "", check, True, True)
-            Assert.Equal("6", check)
-        Finally
-            Global.PmsGuidSourceNet4.My.MySettings.Default("PmsGuidSourceNet4_pmswebservice_Service") = url
-        End Try
+        Dim check As String = "0"
+        StubServer.WithLicenceServiceUnreachable(Sub() Call New JK_ClassSyManager().JK_LoadWebserviceForGuidCreation("L-100", "9876543210", "", "", check, True, True))
+        Assert.Equal("6", check)
+    End Sub
+
+    <Fact>
+    Public Sub AsyncCallsReportTheServicesAnswersThroughTheirCompletedEvents()
+        StubServer.FileLicences("L-100" & vbTab & "9876543210" & vbTab & "a@b.c" & vbTab & "Acme")
+        Dim vendor As New com.telsavia.pmsWebService
+        Dim licence As New pmswebservice.Service
+        Dim answers As New List(Of String)
+        AddHandler vendor.asWSCheckServicesCompleted, Sub(s, e) answers.Add(e.Result)
+        AddHandler licence.CheckAndSetGuidMultiUserWithGstnoCompleted, Sub(s, e) answers.Add("[" & e.Result & "] " & e.check)
+        vendor.asWSCheckServicesAsync(15, "9876543210", "15/12/2026", False)
+        licence.CheckAndSetGuidMultiUserWithGstnoAsync("L-100", "", "9876543210", "", "", "6", 0, True, True)
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do While answers.Count < 2 AndAlso watch.Elapsed.TotalSeconds < 30
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.Equal({"[] 0", "OK"}, answers.OrderBy(Function(a) a))
     End Sub
 End Class

@@ -1,7 +1,5 @@
 Imports Mono.Data.Sqlite
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>The host's database, made as the example makes it: a SQLite file from src/pms1.sql.</summary>
 Public Module TestDatabase
     Public ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
