@@ -97,8 +97,8 @@ End Class
 Public Class Parameters
     Friend ReadOnly List As New List(Of Parameter)
 
-    Public Sub Append(ByVal Object_ As Parameter)
-        List.Add(Object_)
+    Public Sub Append(ByVal param As Parameter)
+        List.Add(param)
     End Sub
 End Class
 
