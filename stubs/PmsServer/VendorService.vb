@@ -21,14 +21,14 @@ Public Class VendorService
         Dim header As String() = lines(0).Split(ControlChars.Tab)
         For Each line As String In lines.Skip(1).Where(Function(l) l.Trim() <> "")
             Dim cells As String() = line.Split(ControlChars.Tab)
-            rows.Add(Columns.Select(Function(c) If(Array.IndexOf(header, c) >= 0 AndAlso Array.IndexOf(header, c) < cells.Length, cells(Array.IndexOf(header, c)), "")).ToArray())
+            rows.Add(Columns.Select(Function(c) Array.IndexOf(header, c)).Select(Function(i) If(i >= 0 AndAlso i < cells.Length, cells(i), "")).ToArray())
         Next
         Return rows
     End Function
 
-    Private Shared Function Matching(column As String, value As String) As List(Of String())
+    Private Shared Function Matching(rows As List(Of String()), column As String, value As String) As List(Of String())
         Dim index As Integer = Array.IndexOf(Columns, column)
-        Return ReadLicences().Where(Function(r) value <> "" AndAlso String.Equals(r(index), value, StringComparison.OrdinalIgnoreCase)).ToList()
+        Return rows.Where(Function(r) value <> "" AndAlso String.Equals(r(index), value, StringComparison.OrdinalIgnoreCase)).ToList()
     End Function
 
     Private Shared Sub Append(name As String, ParamArray cells As String())
@@ -41,7 +41,7 @@ Public Class VendorService
     <OperationContract>
     Public Function asWSCheckServices(asServiceType As Integer, asPartyReg As String, asCurrentDate As String, asCheckRegistrationValidity As Boolean) As String
         Dim column As String = If(asServiceType = 15, "mobileno", If(asServiceType = 16, "emailid", Nothing))
-        If column IsNot Nothing AndAlso Matching(column, If(asPartyReg, "").Trim()).Count > 0 Then Return "OK"
+        If column IsNot Nothing AndAlso Matching(ReadLicences(), column, If(asPartyReg, "").Trim()).Count > 0 Then Return "OK"
         Return "FAILED"
     End Function
 
@@ -64,7 +64,7 @@ Public Class VendorService
         For Each c As String In Columns.Take(7)
             table.Columns.Add(c)
         Next
-        Dim rows = If(If(mobileno, "") <> "", Matching("mobileno", mobileno), Matching("emailid", If(emailid, "")))
+        Dim rows = If(If(mobileno, "") <> "", Matching(ReadLicences(), "mobileno", mobileno), Matching(ReadLicences(), "emailid", If(emailid, "")))
         For Each r As String() In rows
             table.Rows.Add(r.Take(7).ToArray())
         Next
@@ -90,15 +90,13 @@ Public Class VendorService
     ''' <summary>Stores the other mobile, email, WhatsApp, Facebook and Twitter values on the licences that match.</summary>
     Private Shared Function UpdateExtraInfo(column As String, value As String, extra As String()) As String
         SyncLock Lock
-            Dim index As Integer = Array.IndexOf(Columns, column)
             Dim rows As List(Of String()) = ReadLicences()
-            Dim updated As Integer = 0
-            For Each r As String() In rows.Where(Function(x) If(value, "") <> "" AndAlso String.Equals(x(index), value, StringComparison.OrdinalIgnoreCase))
+            Dim updated As List(Of String()) = Matching(rows, column, If(value, ""))
+            For Each r As String() In updated
                 Array.Copy(extra.Select(Function(e) If(e, "")).ToArray(), 0, r, 7, 5)
-                updated += 1
             Next
             File.WriteAllLines(DataFile("licences.txt"), {String.Join(ControlChars.Tab, Columns)}.Concat(rows.Select(Function(r) String.Join(ControlChars.Tab, r))))
-            Return If(updated > 0, "OK", "FAILED")
+            Return If(updated.Count > 0, "OK", "FAILED")
         End SyncLock
     End Function
 

@@ -102,8 +102,9 @@ Public Class OtpFormTests
         form.txttwitter.Text = "@acme"
         form.Button1.PerformClick()
         Dim lines As String() = System.IO.File.ReadAllLines(Path.Combine(StubServer.Data, "licences.txt"))
-        Assert.EndsWith(vbTab & "9000000003" & vbTab & "other@b.c" & vbTab & "9000000004" & vbTab & "fb/acme" & vbTab & "@acme", lines(1))
-        Assert.EndsWith(vbTab & "9000000003" & vbTab & "other@b.c" & vbTab & "9000000004" & vbTab & "fb/acme" & vbTab & "@acme", lines(2))
+        For Each line As String In {lines(1), lines(2)}
+            Assert.EndsWith(vbTab & "9000000003" & vbTab & "other@b.c" & vbTab & "9000000004" & vbTab & "fb/acme" & vbTab & "@acme", line)
+        Next
         Assert.DoesNotContain("9000000003", lines(3))
         Assert.Equal("PMS: Updation For Extra Information Successful.", boxes.Seen.Last())
     End Sub
