@@ -9,6 +9,7 @@ Module Program
     <STAThread>
     Sub Main(args As String())
         Dim folder As String = Application.StartupPath
+        Directory.SetCurrentDirectory(folder)
         Dim database As String = Path.Combine(folder, "pms1.mdb")
         If Not File.Exists(database) Then
             Using db As New SqliteConnection("Data Source=" & database)
@@ -21,7 +22,7 @@ Module Program
 
         Dim operatorName As String = If(args.Length > 0, args(0), "admin")
         Dim con As New ADODB.Connection
-        con.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & folder & "\pms1.mdb;Persist Security Info=False;Jet OLEDB:Database Password=AAA", "", "", -1)
+        con.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=pms1.mdb;Persist Security Info=False;Jet OLEDB:Database Password=AAA", "", "", -1)
         Dim licence As New PmsGuidSourceNet4.main(con, operatorName)
         licence.JK_LoadMain(operatorName, con, True)
 

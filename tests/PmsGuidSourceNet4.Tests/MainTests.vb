@@ -69,8 +69,8 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub RegisteringFromAKeyFileStoresItsLastLineAndDeletesTheFolderOnlyWhenAsked()
-        Dim m As New main()
+    Public Sub RegisteringFromAKeyFileStoresItsLastLineUnderTheDataFileAndDeletesTheFolderOnlyWhenAsked()
+        Dim m As New main(TestDatabase.Open(), "clerk")
         Assert.Equal("0", m.jkCreateGuidByKeyFile("K.TXT"))
         Directory.CreateDirectory(keyFolder)
         System.IO.File.WriteAllText(Path.Combine(keyFolder, "K.TXT"), "")
@@ -78,7 +78,7 @@ Public Class MainTests
         System.IO.File.WriteAllText(Path.Combine(keyFolder, "K.TXT"), "first" & vbCrLf & "last")
         Assert.Equal("last", m.jkCreateGuidByKeyFile("K.TXT", False))
         Assert.True(Directory.Exists(keyFolder))
-        Assert.Equal("last", New JK_KeyRegistration().JK_ReadRegKeys("RegistrySetValueForMyOperator"))
+        Assert.Equal("last", New JK_KeyRegistration().JK_ReadRegKeys("RegistrySetValueForMyOperator", "pms1.mdb"))
         Assert.Equal("last", m.jkCreateGuidByKeyFile("K.TXT"))
         Assert.False(Directory.Exists(keyFolder))
     End Sub

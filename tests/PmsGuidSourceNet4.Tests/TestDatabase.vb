@@ -4,7 +4,7 @@ Imports Mono.Data.Sqlite
 Public Module TestDatabase
     Public ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
 
-    ''' <summary>Makes pms1.mdb afresh beside the tests, runs the given SQL in it and opens it through ADODB.</summary>
+    ''' <summary>Makes pms1.mdb afresh beside the tests, runs the given SQL in it and opens it through ADODB by its file name, from its folder.</summary>
     Public Function Open(ParamArray statements() As String) As ADODB.Connection
         Dim file As String = Path.Combine(Folder, "pms1.mdb")
         If System.IO.File.Exists(file) Then System.IO.File.Delete(file)
@@ -16,8 +16,9 @@ Public Module TestDatabase
                 End Using
             Next
         End Using
+        Directory.SetCurrentDirectory(Folder)
         Dim con As New ADODB.Connection
-        con.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Folder.TrimEnd("/"c) & "\pms1.mdb;Persist Security Info=False;Jet OLEDB:Database Password=AAA", "", "", -1)
+        con.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=pms1.mdb;Persist Security Info=False;Jet OLEDB:Database Password=AAA", "", "", -1)
         Return con
     End Function
 End Module
