@@ -19,9 +19,10 @@ Public Class VendorService
         Dim lines As String() = File.ReadAllLines(DataFile("licences.txt"))
         If lines.Length = 0 Then Return rows
         Dim header As String() = lines(0).Split(ControlChars.Tab)
+        Dim positions As Integer() = Columns.Select(Function(c) Array.IndexOf(header, c)).ToArray()
         For Each line As String In lines.Skip(1).Where(Function(l) l.Trim() <> "")
             Dim cells As String() = line.Split(ControlChars.Tab)
-            rows.Add(Columns.Select(Function(c) Array.IndexOf(header, c)).Select(Function(i) If(i >= 0 AndAlso i < cells.Length, cells(i), "")).ToArray())
+            rows.Add(positions.Select(Function(i) If(i >= 0 AndAlso i < cells.Length, cells(i), "")).ToArray())
         Next
         Return rows
     End Function
