@@ -474,7 +474,9 @@ L0:
             Return "0"
         End If
 
-        JK_KeyRegistration1.JK_CreateAndSetKeys(RegKeyValue, "RegistrySetValueForMyOperator", Proinfo)
+        If JK_KeyRegistration1.JK_CreateAndSetKeys(RegKeyValue, "RegistrySetValueForMyOperator", Proinfo) = 0 Then
+            Return "0"
+        End If
 
         If DellKeyFile = True Then
             Directory.Delete(FileName & "\RegKeySet", True)

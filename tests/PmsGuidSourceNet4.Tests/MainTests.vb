@@ -81,6 +81,12 @@ Public Class MainTests
         Assert.Equal("last", New JK_KeyRegistration().JK_ReadRegKeys("RegistrySetValueForMyOperator", "pms1.mdb"))
         Assert.Equal("last", m.jkCreateGuidByKeyFile("K.TXT"))
         Assert.False(Directory.Exists(keyFolder))
+        ' A value that can't be stored (Mono's registry can't name a key after an absolute path) keeps its file.
+        Directory.CreateDirectory(keyFolder)
+        System.IO.File.WriteAllText(Path.Combine(keyFolder, "K.TXT"), "kept")
+        m.Proinfo = Path.Combine(TestDatabase.Folder, "pms1.mdb")
+        Assert.Equal("0", m.jkCreateGuidByKeyFile("K.TXT"))
+        Assert.True(System.IO.File.Exists(Path.Combine(keyFolder, "K.TXT")))
     End Sub
 
     <Fact>
