@@ -19,9 +19,9 @@ Module pms
     Public Declare Function SetParent Lib "user32" (ByVal hWndChild As Integer, ByVal hWndNewParent As Integer) As Integer
     Public Declare Function GetWindowRect Lib "user32" (ByVal hwnd As Integer, ByRef lpRect As RECT) As Integer
     Public Structure RECT
-        Dim Left_Renamed As Integer
+        Dim Left As Integer
         Dim Top As Integer
-        Dim Right_Renamed As Integer
+        Dim Right As Integer
         Dim bottom As Integer
     End Structure
 
@@ -177,9 +177,9 @@ Module pms
         Dim obj As New Encrypt
         Dim k As Integer = 0
         Dim rs As New ADODB.Recordset
-        ' A static cursor (3) is needed so RecordCount gives the real count; a forward-only cursor
+        ' A static cursor is needed so RecordCount gives the real count; a forward-only cursor
         ' reports -1.
-        rs.Open("select * from Company", G_con, 3, -1)
+        rs.Open("select * from Company", G_con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockUnspecified)
         k = rs.RecordCount
         If k > 0 Then
             rs.MoveFirst()
@@ -222,20 +222,20 @@ Module pms
         Return Information
     End Function
     ''' <summary>
-    ''' Enter (character 13) sends Tab to move focus forward. No return value is ever set, so
+    ''' Enter (a carriage return) sends Tab to move focus forward. No return value is ever set, so
     ''' callers always get 0.
     ''' </summary>
     Function KeyF(ByVal K As System.Windows.Forms.KeyPressEventArgs) As Integer
         On Error Resume Next
-        If Asc(K.KeyChar) = 13 Then
+        If K.KeyChar = ControlChars.Cr Then
             SendKeys.Send(vbTab)
 
         End If
     End Function
     Public Function Keyb(ByVal K As System.Windows.Forms.KeyEventArgs) As Integer
         On Error Resume Next
-        ' Key code 38 is Up arrow. Shift+Tab moves focus back.
-        If K.KeyCode = 38 Then
+        ' Up arrow sends Shift+Tab, which moves focus back.
+        If K.KeyCode = Keys.Up Then
             SendKeys.Send("+" & vbTab)
         End If
     End Function
