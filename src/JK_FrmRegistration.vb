@@ -33,8 +33,7 @@ Friend Class JK_FrmRegistration
         ' that stays on the form must enable it again.
         cmdVerify.Enabled = False
         System.Windows.Forms.Application.DoEvents()
-        Dim rs1 As New ADODB.Recordset
-        Dim dir As New JK_ClassSyManager
+        Dim ClassSyManagerJK As New JK_ClassSyManager
         ' KeyReturn starts at "6". If the service call raises an error or leaves the value
         ' unchanged, the "Unable to connect server" branch runs.
         Dim KeyReturn As String = "6"
@@ -53,23 +52,23 @@ Friend Class JK_FrmRegistration
         End If
         ' Under On Error Resume Next, an error here is swallowed and execution carries on to the
         ' checks below with KeyReturn still "6".
-        dir.JK_LoadWebserviceForGuidCreation(txtLicenseNo.Text, txtMobileNo.Text, txtEmail.Text, txtGstno.Text, KeyReturn, True, True, CType(pms.G_con, ADODB._Connection).Properties(7).Value.ToString())
+        ClassSyManagerJK.JK_LoadWebserviceForGuidCreation(txtLicenseNo.Text, txtMobileNo.Text, txtEmail.Text, txtGstno.Text, KeyReturn, True, True, pms.G_con.Properties(7).Value.ToString())
         If KeyReturn = "2" Then 'Active
             ' A non-blank ServerErrorMsg overrides the success code. Registration counts as
             ' successful only when it is blank.
-            If dir.ServerErrorMsg.Trim = "" Then
+            If ClassSyManagerJK.ServerErrorMsg.Trim = "" Then
             Else
                 MsgBox("Registration Not SuccessFull !!!", MsgBoxStyle.Information, "License Verification")
-                MsgBox(dir.ServerErrorMsg.Trim, MsgBoxStyle.Information, "License Verification")
+                MsgBox(ClassSyManagerJK.ServerErrorMsg.Trim, MsgBoxStyle.Information, "License Verification")
                 cmdVerify.Enabled = True
                 Exit Sub
             End If
             MsgBox("Registration SuccessFull !!!", MsgBoxStyle.Information, "License Verification")
-            If dir.ServerMsg.Trim = "" Then
+            If ClassSyManagerJK.ServerMsg.Trim = "" Then
             Else
-                MsgBox(dir.ServerMsg.Trim, MsgBoxStyle.Information, "License Verification")
+                MsgBox(ClassSyManagerJK.ServerMsg.Trim, MsgBoxStyle.Information, "License Verification")
             End If
-            Dim closemsg As String = "After successfull registration, It is required to restart The Programme." & Chr(13) & "Click OK to Close The Programme."
+            Dim closemsg As String = "After successfull registration, It is required to restart The Programme." & vbCr & "Click OK to Close The Programme."
             MsgBox(closemsg, MsgBoxStyle.Information, "License Verification")
             Me.Close()
             System.Windows.Forms.Application.Exit()
@@ -78,19 +77,19 @@ Friend Class JK_FrmRegistration
             ' launches the new process before this one ends.
             ReStartExe()
         ElseIf KeyReturn = "1" Then 'RE-ACTIVE
-            If dir.ServerErrorMsg.Trim = "" Then
+            If ClassSyManagerJK.ServerErrorMsg.Trim = "" Then
             Else
                 MsgBox("Registration Not SuccessFull !!!", MsgBoxStyle.Information, "License Verification")
-                MsgBox(dir.ServerErrorMsg.Trim, MsgBoxStyle.Information, "License Verification")
+                MsgBox(ClassSyManagerJK.ServerErrorMsg.Trim, MsgBoxStyle.Information, "License Verification")
                 cmdVerify.Enabled = True
                 Exit Sub
             End If
             MsgBox("Registration SuccessFull !!!", MsgBoxStyle.Information, "License Verification")
-            If dir.ServerMsg.Trim = "" Then
+            If ClassSyManagerJK.ServerMsg.Trim = "" Then
             Else
-                MsgBox(dir.ServerMsg.Trim, MsgBoxStyle.Information, "License Verification")
+                MsgBox(ClassSyManagerJK.ServerMsg.Trim, MsgBoxStyle.Information, "License Verification")
             End If
-            Dim closemsg As String = "After successfull registration, It is required to restart The Programme." & Chr(13) & "Click OK to Close The Programme."
+            Dim closemsg As String = "After successfull registration, It is required to restart The Programme." & vbCr & "Click OK to Close The Programme."
             MsgBox(closemsg, MsgBoxStyle.Information, "License Verification")
             Me.Close()
             System.Windows.Forms.Application.Exit()
@@ -104,16 +103,16 @@ Friend Class JK_FrmRegistration
         ElseIf KeyReturn = "5" Then   'NO OF LAPTOP EXCEED
             MsgBox("Number Of Working Computer is Exceed !!!", MsgBoxStyle.Exclamation, "License Verification")
         ElseIf KeyReturn = "6" Then
-            MsgBox("Unable to connect server !!!" & Chr(13) & Chr(10) & "Please try again later.", MsgBoxStyle.Exclamation, "License Verification")
-            If dir.ServerErrorMsg.Trim = "" Then
+            MsgBox("Unable to connect server !!!" & vbCrLf & "Please try again later.", MsgBoxStyle.Exclamation, "License Verification")
+            If ClassSyManagerJK.ServerErrorMsg.Trim = "" Then
             Else
-                MsgBox(dir.ServerErrorMsg.Trim, MsgBoxStyle.Information, "License Verification")
+                MsgBox(ClassSyManagerJK.ServerErrorMsg.Trim, MsgBoxStyle.Information, "License Verification")
             End If
             GoTo ExitHere
         Else
-            If dir.ServerErrorMsg.Trim = "" Then
+            If ClassSyManagerJK.ServerErrorMsg.Trim = "" Then
             Else
-                MsgBox("Server temporarily unavailable !!!" & Chr(13) & Chr(10) & "Please try after sometime.", MsgBoxStyle.Exclamation, "License Verification")
+                MsgBox("Server temporarily unavailable !!!" & vbCrLf & "Please try after sometime.", MsgBoxStyle.Exclamation, "License Verification")
                 cmdVerify.Enabled = True
                 Exit Sub
             End If

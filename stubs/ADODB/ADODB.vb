@@ -25,12 +25,7 @@ Public Enum ParameterDirectionEnum
     adParamInput = 1
 End Enum
 
-Public Interface _Connection
-    ReadOnly Property Properties As Properties
-End Interface
-
 Public Class Connection
-    Implements _Connection
 
     Private ReadOnly settings As New DbConnectionStringBuilder
     Friend Database As SqliteConnection
@@ -42,7 +37,7 @@ Public Class Connection
         End Get
     End Property
 
-    Public ReadOnly Property Properties As Properties Implements _Connection.Properties
+    Public ReadOnly Property Properties As Properties
         Get
             Return New Properties(Me)
         End Get
