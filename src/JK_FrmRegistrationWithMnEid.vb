@@ -33,16 +33,10 @@ Friend Class JK_FrmRegistrationWithMnEid
 
     Private Sub asFormLoading()
         On Error Resume Next
-        Dim Ln As String
-        Dim WhatToDo As  String
-        WhatToDo = "SHOW"
-        Ln = "Checking Internet..."
-        asShowLoading(WhatToDo, Ln)
+        asShowLoading("SHOW", "Checking Internet...")
         asCheckInterNetConnect()
 
-        WhatToDo = "HIDE"
-        Ln = "Processing..."
-        asShowLoading(WhatToDo, Ln)
+        asShowLoading("HIDE", "Processing...")
         System.Windows.Forms.Application.DoEvents()
 
     End Sub
@@ -130,29 +124,29 @@ Friend Class JK_FrmRegistrationWithMnEid
          End If 
 
          Dim mywebservice As New com.telsavia.pmsWebService 
-         Dim X As String = ""
-         Dim Y As String = ""
+         Dim MobileStatus As String = ""
+         Dim EmailStatus As String = ""
          
              If Me.txtMobileNo.Text.Trim <> ""  Then
-                 X = mywebservice.asWSCheckServices(15, Me.txtMobileNo.Text , Format(Date.Now, "dd/MM/yyyy"), False)
-                 Y = mywebservice.asWSCheckServices(16, Me.txtMobileNo.Text , Format(Date.Now, "dd/MM/yyyy"), False) 
+                 MobileStatus = mywebservice.asWSCheckServices(15, Me.txtMobileNo.Text , Format(Date.Now, "dd/MM/yyyy"), False)
+                 EmailStatus = mywebservice.asWSCheckServices(16, Me.txtMobileNo.Text , Format(Date.Now, "dd/MM/yyyy"), False) 
              End If
                
           
-         If X.ToUpper = "FAILED" And Y.ToUpper = "FAILED" Then
+         If MobileStatus.ToUpper = "FAILED" And EmailStatus.ToUpper = "FAILED" Then
             MsgBox("Enter Registered Mobile No OR Email Adress ", MsgBoxStyle.Information OR MsgBoxStyle.OKOnly , "PMS")
             Me.txtMobileNo.Focus()
             Me.btnouterreglater.Visible= True
             Exit Sub 
          End If 
 
-         If X.ToUpper = "OK" Or Y.ToUpper = "OK" Then 
+         If MobileStatus.ToUpper = "OK" Or EmailStatus.ToUpper = "OK" Then 
              Me.txtotp.Text = generateOTP()
              Me.GroupBox1.Visible = True
-             If X.ToUpper = "OK" Then 
+             If MobileStatus.ToUpper = "OK" Then 
                  mywebservice.mpSendSMS(Me.txtMobileNo.Text.Trim, "Dear Sir/Madam,Your OTP : " & Me.txtotp.Text & " For Registration PMS.")
                  MsgBox("PMS has sent a SMS with 4 digit OTP to verify in your mobile.", MsgBoxStyle.OKOnly OR MsgBoxStyle.MsgBoxHelp, "PMS")
-              ElseIf Y.ToUpper = "OK" Then
+              ElseIf EmailStatus.ToUpper = "OK" Then
                  mywebservice.SendMail(Me.txtMobileNo.Text.Trim,"PMS OTP Response","Dear Sir/Madam,Your OTP : " & Me.txtotp.Text & " For Registration PMS.")
                  MsgBox("PMS has sent a SMS with 4 digit OTP to verify in your email. ", MsgBoxStyle.OKOnly OR MsgBoxStyle.MsgBoxHelp, "PMS")
              End If 
@@ -179,7 +173,7 @@ Friend Class JK_FrmRegistrationWithMnEid
             End If
 
             If Me.txtotp.Text = "" Then
-                MsgBox("Request for OTP First." & Chr(13) & "Either OTP Invalid or Expired", MsgBoxStyle.Information OR MsgBoxStyle.OKOnly, "PMS")
+                MsgBox("Request for OTP First." & vbCr & "Either OTP Invalid or Expired", MsgBoxStyle.Information OR MsgBoxStyle.OKOnly, "PMS")
                 Me.txtMobileNo.Focus()
                 Exit Sub
             End If
@@ -187,16 +181,16 @@ Friend Class JK_FrmRegistrationWithMnEid
             Me.GroupBox3.Visible = False
             Me.Frame1.Visible = True
 
-            Dim X As String = ""
-            Dim Y As String = ""
+            Dim MobileStatus As String = ""
+            Dim EmailStatus As String = ""
             Dim mywebservice As New com.telsavia.pmsWebService
 
             If Me.txtMobileNo.Text.Trim <> "" Then
-                X = mywebservice.asWSCheckServices(15, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
-                Y = mywebservice.asWSCheckServices(16, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
+                MobileStatus = mywebservice.asWSCheckServices(15, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
+                EmailStatus = mywebservice.asWSCheckServices(16, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
             End If
 
-            If X.ToUpper = "FAILED" And Y.ToUpper = "FAILED" Then
+            If MobileStatus.ToUpper = "FAILED" And EmailStatus.ToUpper = "FAILED" Then
                 MsgBox("Enter Registered Mobile No OR Email Adress ", MsgBoxStyle.Information OR MsgBoxStyle.OKOnly, "PMS")
                 Me.Frame1.Visible = True
                 Me.GroupBox3.Visible = False
@@ -207,7 +201,7 @@ Friend Class JK_FrmRegistrationWithMnEid
                 Exit Sub
             End If
 
-            If X.ToUpper = "OK" Or Y.ToUpper = "OK" Then
+            If MobileStatus.ToUpper = "OK" Or EmailStatus.ToUpper = "OK" Then
                 Me.txtfillotp.Tag = Val(Me.txtfillotp.Tag) + 1
                 If Val(Me.txtfillotp.Tag) > 3 Then
                     Me.txtotp.Text = ""
@@ -264,13 +258,11 @@ Friend Class JK_FrmRegistrationWithMnEid
     Private Sub btnregister_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnregister.Click
         Try
             Dim mywebservice As com.telsavia.pmsWebService
-            Dim RSGuidCheck As ADODB.Recordset
-            Dim goAS As JK_ClassSyManager
+            Dim ClassSyManagerJK As JK_ClassSyManager
             Dim ReturnValue As String
-            Dim Y As String = ""
-            Dim X As String = ""
+            Dim EmailStatus As String = ""
+            Dim MobileStatus As String = ""
             Dim LicNo As String = ""
-            Dim CheckTpInternet As Boolean
             With Me.DataGridView1
                 If .RowCount = 0 Then Exit Sub
                 Dim i As Integer
@@ -284,39 +276,36 @@ Friend Class JK_FrmRegistrationWithMnEid
             mywebservice = New com.telsavia.pmsWebService
 
             If Me.txtMobileNo.Text.Trim <> "" Then
-                X = mywebservice.asWSCheckServices(15, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
-                Y = mywebservice.asWSCheckServices(16, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
+                MobileStatus = mywebservice.asWSCheckServices(15, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
+                EmailStatus = mywebservice.asWSCheckServices(16, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
             End If          
                       
-            CheckTpInternet = (X.ToUpper = "OK" Or Y.ToUpper = "OK")
-
-            RSGuidCheck = New ADODB.Recordset
-            goAS = New JK_ClassSyManager            
+            ClassSyManagerJK = New JK_ClassSyManager            
             ReturnValue = "6"
 
             If Trim(LicNo) = "" Then Exit Sub
 
-            If X.ToUpper = "OK" Then
-                goAS.JK_LoadWebserviceForGuidCreation(LicNo, Me.txtMobileNo.Text, "", "", ReturnValue, True, False, G_con.Properties(7).Value)
-            ElseIf Y.ToUpper = "OK" Then
-                goAS.JK_LoadWebserviceForGuidCreation(LicNo, "", Me.txtMobileNo.Text, "", ReturnValue, True, False, G_con.Properties(7).Value)
+            If MobileStatus.ToUpper = "OK" Then
+                ClassSyManagerJK.JK_LoadWebserviceForGuidCreation(LicNo, Me.txtMobileNo.Text, "", "", ReturnValue, True, False, G_con.Properties(7).Value)
+            ElseIf EmailStatus.ToUpper = "OK" Then
+                ClassSyManagerJK.JK_LoadWebserviceForGuidCreation(LicNo, "", Me.txtMobileNo.Text, "", ReturnValue, True, False, G_con.Properties(7).Value)
             End If
 
             If (ReturnValue = "2") Then
                 MsgBox("Already Registered User !!! ", vbInformation + vbOKOnly, "License Verification")
-                If Not goAS.ServerMsg.Trim = "" Then
-                    MsgBox(goAS.ServerMsg.Trim, vbInformation + vbOKOnly, "License Verification")
+                If Not ClassSyManagerJK.ServerMsg.Trim = "" Then
+                    MsgBox(ClassSyManagerJK.ServerMsg.Trim, vbInformation + vbOKOnly, "License Verification")
                 End If
             ElseIf (ReturnValue = "1") Then
                 MsgBox("Registration SuccessFull !!!", vbInformation + vbOKOnly, "License Verification")
                 Me.Close()
-                If Not goAS.ServerMsg.Trim = "" Then
-                    MsgBox(goAS.ServerMsg.Trim, vbInformation + vbOKOnly, "License Verification")
+                If Not ClassSyManagerJK.ServerMsg.Trim = "" Then
+                    MsgBox(ClassSyManagerJK.ServerMsg.Trim, vbInformation + vbOKOnly, "License Verification")
                 End If
-                MsgBox("After successfull registration, It is required to restart The Programme." & Chr(13) & "Click OK to Close The Programme.", vbInformation + vbOKOnly, "License Verification")
+                MsgBox("After successfull registration, It is required to restart The Programme." & vbCr & "Click OK to Close The Programme.", vbInformation + vbOKOnly, "License Verification")
                 Application.Exit()
             ElseIf (ReturnValue = "3") Then
-                MsgBox("You are not Registered !!!" & Chr(13) & "OR" & Chr(13) & "Either Email OR MobileNo is Required !!!", vbInformation + vbOKOnly, "License Verification")
+                MsgBox("You are not Registered !!!" & vbCr & "OR" & vbCr & "Either Email OR MobileNo is Required !!!", vbInformation + vbOKOnly, "License Verification")
             ElseIf (ReturnValue = "4") Then
                 MsgBox("Your License Period Has Been Expired !!!", vbExclamation + vbOKOnly, "License Verification")
             ElseIf (ReturnValue = "5") Then
@@ -428,18 +417,18 @@ Friend Class JK_FrmRegistrationWithMnEid
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
 
-            Dim X As String = ""
-            Dim Y As String = ""
+            Dim MobileStatus As String = ""
+            Dim EmailStatus As String = ""
             Dim mywebservice As New com.telsavia.pmsWebService
 
             If Me.txtMobileNo.Text.Trim <> "" Then
-                X = mywebservice.asWSCheckServices(15, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
-                Y = mywebservice.asWSCheckServices(16, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
+                MobileStatus = mywebservice.asWSCheckServices(15, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
+                EmailStatus = mywebservice.asWSCheckServices(16, Me.txtMobileNo.Text, Format(Date.Now, "dd/MM/yyyy"), False)
             End If
-            If X.ToUpper = "OK" Or Y.ToUpper = "OK" Then
-                If (X.ToUpper = "OK") Then
+            If MobileStatus.ToUpper = "OK" Or EmailStatus.ToUpper = "OK" Then
+                If (MobileStatus.ToUpper = "OK") Then
                     mywebservice.mpUpdateExtraInfoMob(Me.txtMobileNo.Text.Trim, Me.txtothermno.Text.Trim, Me.txtotheremail.Text.Trim, Me.txtwhatsapp.Text.Trim, Me.txtfacebook.Text.Trim, Me.txttwitter.Text.Trim)
-                ElseIf (Y.ToUpper = "OK") Then
+                ElseIf (EmailStatus.ToUpper = "OK") Then
                     mywebservice.mpUpdateExtraInfoEmail(Me.txtMobileNo.Text.Trim, Me.txtothermno.Text.Trim, Me.txtotheremail.Text.Trim, Me.txtwhatsapp.Text.Trim, Me.txtfacebook.Text.Trim, Me.txttwitter.Text.Trim)
                 End If
 
