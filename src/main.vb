@@ -85,11 +85,11 @@ Public Class main
 
         Dim HardDiskSig As String = ""
 
-        Dim ReadByte As String = ""
+        Dim TillValid As String = ""
 
         Dim NoOfSys1 As String = ""
 
-        JK_LoadGuidInformation(GetLicNo1, HardDiskSig, rGuidNo, ReadByte, NoOfSys1, DataFilePath)
+        JK_LoadGuidInformation(GetLicNo1, HardDiskSig, rGuidNo, TillValid, NoOfSys1, DataFilePath)
 
         GetLicNoForCloud = GetLicNo1
 
@@ -180,8 +180,6 @@ L0:
 
     Public Sub JK_LoadMain(ByVal OperatorName As String, ByVal R_Con As ADODB.Connection, ByVal CheckLicNo As Boolean, Optional ByRef R_pwd As String = "", Optional ByRef R_file As String = "")
         On Error GoTo L0
-
-        Dim Encryption1 As New Encrypt
 
         If Not OperatorName = "" Then
             pms.LoginOperator = OperatorName
@@ -410,11 +408,11 @@ L0:
         On Error GoTo L0
 
         Dim FGetPath As String = ""
-        Dim FileName As String = ""
+        Dim AppFolder As String = ""
         Dim RegKeyValue As String = ""
 
-        FileName = My.Application.Info.DirectoryPath
-        FGetPath = FileName & "\RegKeySet"
+        AppFolder = My.Application.Info.DirectoryPath
+        FGetPath = AppFolder & "\RegKeySet"
 
         If Not Directory.Exists(FGetPath) Then
             Directory.CreateDirectory(FGetPath)
@@ -439,7 +437,7 @@ L0:
         objWriter.Close()
 
         FGetPath = Nothing
-        FileName = Nothing
+        AppFolder = Nothing
         RegKeyValue = Nothing
 
         Exit Sub
@@ -453,11 +451,11 @@ L0:
 
         Dim JK_KeyRegistration1 As New JK_KeyRegistration
         Dim FGetPath As String = ""
-        Dim FileName As String = ""
+        Dim AppFolder As String = ""
         Dim RegKeyValue As String = ""
 
-        FileName = My.Application.Info.DirectoryPath
-        FGetPath = FileName & "\RegKeySet\" & KeyFileName
+        AppFolder = My.Application.Info.DirectoryPath
+        FGetPath = AppFolder & "\RegKeySet\" & KeyFileName
 
         If Not System.IO.File.Exists(FGetPath) Then
             Return "0"
@@ -479,12 +477,12 @@ L0:
         End If
 
         If DellKeyFile = True Then
-            Directory.Delete(FileName & "\RegKeySet", True)
+            Directory.Delete(AppFolder & "\RegKeySet", True)
         End If
 
         JK_KeyRegistration1 = Nothing
         FGetPath = Nothing
-        FileName = Nothing
+        AppFolder = Nothing
         jkCreateGuidByKeyFile = RegKeyValue
 
         Exit Function
